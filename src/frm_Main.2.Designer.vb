@@ -1,0 +1,50 @@
+Partial Class frm_Main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents TrackBar1 As System.Windows.Forms.TrackBar
+    Friend WithEvents chk_AutoGain As System.Windows.Forms.CheckBox
+    Friend WithEvents TP_Settings As System.Windows.Forms.TabPage
+    Friend WithEvents RB_AudioTypeWave As System.Windows.Forms.RadioButton
+    Friend WithEvents RB_AudioTypeMP3 As System.Windows.Forms.RadioButton
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents But_CarmenDir As System.Windows.Forms.Button
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents but_Logdir As System.Windows.Forms.Button
+    Friend WithEvents chkUseUitzendDatum As System.Windows.Forms.CheckBox
+    Friend WithEvents lbl_CarmenDir As System.Windows.Forms.Label
+    Friend WithEvents lbl_OpnameDir As System.Windows.Forms.Label
+    Friend WithEvents TP_Geluidskaart As System.Windows.Forms.TabPage
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents cmb_DevSource As System.Windows.Forms.ComboBox
+    Friend WithEvents cmb_DevInput As System.Windows.Forms.ComboBox
+    Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
+    Friend WithEvents ToolStripStatusLabel1 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ToolStripStatusLabel2 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents txt_uur As System.Windows.Forms.TextBox
+    Friend WithEvents ProgrammaOpDeVoorgrondToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents AudioSoundRecorder1 As AudioSoundRecorder.AudioSoundRecorder
+    Private WithEvents labelVuMeterRight As System.Windows.Forms.Label
+    Private WithEvents labelVuMeterLeft As System.Windows.Forms.Label
+    Public WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents LabelDuration As System.Windows.Forms.Label
+    Friend WithEvents UD_Versterking As System.Windows.Forms.NumericUpDown
+    Friend WithEvents UD_Target As System.Windows.Forms.NumericUpDown
+    Friend WithEvents UD_Min As System.Windows.Forms.NumericUpDown
+    Friend WithEvents OpnameToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents StartRecordToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PauzeRecordToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents StopRecordToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WaarschuwingBijStopToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AudioSoundRecorder2 As AudioSoundRecorder.AudioSoundRecorder
+    Friend WithEvents Opt2VariabelNaamGedeelte As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn3 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn4 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn5 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents IDDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+End Class
