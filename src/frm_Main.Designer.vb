@@ -491,7 +491,6 @@ Partial Class frm_Main
         Me.TblItemsBindingSource.AllowNew = False
         Me.TblItemsBindingSource.DataMember = "tblItems"
         Me.TblItemsBindingSource.DataSource = Me.ItemPlannerServerDataSet
-        Me.TblItemsBindingSource.Sort = "Naam"
         '
         'ItemPlannerServerDataSet
         '
@@ -1213,6 +1212,9 @@ Partial Class frm_Main
         CType(Me.DG_Items, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.TblItemsBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ItemPlannerServerDataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        ' Under Mono the binding source binds its list only once it and its data set have ended
+        ' their initialisation, so the sort comes after that.
+        Me.TblItemsBindingSource.Sort = "Naam"
         Me.GroupBox1.ResumeLayout(False)
         Me.GroupBox1.PerformLayout()
         Me.TabSettings.ResumeLayout(False)
