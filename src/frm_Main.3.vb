@@ -111,7 +111,7 @@ Partial Public Class frm_Main
     ''' This is bound to Click, so setting Checked from code does not store AudioMP3. The setting is
     ''' saved before Naam_Change so the name is built from the new format.
     ''' </summary>
-    Private Sub RB_AudioTypeMP3_CheckedChanged(sender As Object, e As EventArgs) Handles RB_AudioTypeMP3.Click
+    Private Sub RB_AudioTypeMP3_CheckedChanged(sender As Object, e As EventArgs) Handles RB_AudioTypeMP3.Click, RB_AudioTypeWave.Click
         Try
             My.Settings.AudioMP3 = RB_AudioTypeMP3.Checked
             My.Settings.Save()

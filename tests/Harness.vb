@@ -20,6 +20,9 @@ Module Harness
     Public Function NewFolder() As String
         Dim sDir As String = Path.Combine(Path.GetTempPath(), "prtest-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(sDir)
+        For Each sItem In {"ochtend", "nieuws", "avond", "weekend"}
+            Directory.CreateDirectory(Path.Combine(sDir, sItem))
+        Next
         Return sDir
     End Function
 
@@ -33,6 +36,9 @@ Module Harness
             cmd.CommandText = File.ReadAllText("ItemPlannerServer.sql").Replace("/tmp/uitzendingen/", sDir & "/")
             cmd.ExecuteNonQuery()
         End Using
+        For Each sItem In {"ochtend", "nieuws", "avond", "weekend"}
+            Directory.CreateDirectory(Path.Combine(sDir, sItem))
+        Next
         Return sDir
     End Function
 
@@ -42,7 +48,7 @@ Module Harness
         Settings.LogDir = NewFolder()
         Settings.Save()
         Dialogs.Clear()
-        Answer = DialogResult.OK
+        Answer = DialogResult.Yes
         Handler = Nothing
         If m_Timer Is Nothing Then m_Timer = New Timer With {.Interval = 50, .Enabled = True}
     End Sub
@@ -64,6 +70,57 @@ Module Harness
         Loop While watch.ElapsedMilliseconds < nMilliseconds
     End Sub
 
+    Public Function Shown(sText As String) As Boolean
+        Return Dialogs.Exists(Function(d) d.Contains(sText))
+    End Function
+
+    Public Sub SelectItem(frm As frm_Main, sNaam As String)
+        For Each row As DataGridViewRow In frm.DG_Items.Rows
+            If CStr(row.Cells(1).Value) = sNaam Then frm.DG_Items.CurrentCell = row.Cells(1)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Makes the stand-in card's input: for each pair, a 440 Hz tone of that peak (0 is silence)
+    ''' for that many milliseconds, 44100 Hz stereo.
+    ''' </summary>
+    Public Sub SetInput(ParamArray parts As Integer())
+        Dim sFile As String = Path.Combine(NewFolder(), "input.wav")
+        Using writer As New NAudio.Wave.WaveFileWriter(sFile, New NAudio.Wave.WaveFormat(44100, 16, 2))
+            For p As Integer = 0 To parts.Length - 1 Step 2
+                For i As Integer = 0 To parts(p + 1) * 441 \ 10 - 1
+                    Dim bytes = BitConverter.GetBytes(CShort(parts(p) * Math.Sin(2 * Math.PI * 440 * i / 44100)))
+                    writer.Write(bytes, 0, 2)
+                    writer.Write(bytes, 0, 2)
+                Next
+            Next
+        End Using
+        Environment.SetEnvironmentVariable("RECORDER_INPUT", sFile)
+    End Sub
+
+    ''' <summary>Records for the given time with Record and Stop, and gives the moved file.</summary>
+    Public Function Record(frm As frm_Main, nMilliseconds As Integer) As String
+        frm.but_Record.PerformClick()
+        Pump(nMilliseconds)
+        Dim sDestination As String = frm.lbl_ProgrammaNaam2.Text
+        frm.But_Stop.PerformClick()
+        Pump(100)
+        Return sDestination
+    End Function
+
+    ''' <summary>Length and peak of a WAV file.</summary>
+    Public Function Measure(sFile As String) As (Length As TimeSpan, Peak As Integer)
+        Using reader As New NAudio.Wave.WaveFileReader(sFile)
+            Dim bytes(CInt(reader.Length) - 1) As Byte
+            reader.Read(bytes, 0, bytes.Length)
+            Dim nPeak As Integer
+            For i As Integer = 0 To bytes.Length - 2 Step 2
+                nPeak = Math.Max(nPeak, Math.Abs(CInt(BitConverter.ToInt16(bytes, i))))
+            Next
+            Return (reader.TotalTime, nPeak)
+        End Using
+    End Function
+
     Public Sub Close(frm As frm_Main)
         frm.Dispose()
         Pump(50)
@@ -74,7 +131,7 @@ Module Harness
             If Not f.Modal OrElse Not f.Visible Then Continue For
             If Handler IsNot Nothing AndAlso Handler(f) Then Continue For
             Dim field = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
-            Dialogs.Add(f.Text & ": " & If(field IsNot Nothing, CStr(field.GetValue(f)), ""))
+            Dialogs.Add(f.Name & " " & f.Text & ": " & If(field IsNot Nothing, CStr(field.GetValue(f)), ""))
             f.DialogResult = If(TypeOf f Is frm_Splash, DialogResult.OK, Answer)
         Next
     End Sub

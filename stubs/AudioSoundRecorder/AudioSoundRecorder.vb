@@ -173,7 +173,8 @@ Public Class AudioSoundRecorder
         If EncodeFormats.ForRecording = enumEncodingFormats.enumMP3 Then
             Dim info As New ProcessStartInfo("lame") With {.UseShellExecute = False, .RedirectStandardInput = True}
             info.Arguments = String.Format("--quiet -r -s 44.1 --bitwidth 16 --signed --little-endian -m j --cbr -b {0} --tc {1} --tt {2} --tl {3} --ty {4} - {5}",
-                EncodeFormats.MP3.CBR \ 1000, Quote(m_sTagComment), Quote(m_sTagTitle), Quote(m_sTagAlbum), m_nTagYear, Quote(sFile))
+                EncodeFormats.MP3.CBR \ 1000, Quote(m_sTagComment), Quote(m_sTagTitle), Quote(m_sTagAlbum), m_nTagYear, Quote(sFile.Replace("\"c, Path.DirectorySeparatorChar)))
+            ' lame is a native program: the file name gets this system's separators.
             m_Lame = Process.Start(info)
             m_Out = m_Lame.StandardInput.BaseStream
         Else
