@@ -58,7 +58,6 @@ Partial Class frm_Data
         '
         'TblItemsDataGridView
         '
-        Me.TblItemsDataGridView.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
         Me.TblItemsDataGridView.DataSource = Me.TblItemsBindingSource
         Me.TblItemsDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.TblItemsDataGridView.Location = New System.Drawing.Point(0, 25)

@@ -513,7 +513,7 @@ Partial Class frm_Main
         'lbl_UitzendDatum
         '
         Me.lbl_UitzendDatum.AutoSize = True
-        Me.lbl_UitzendDatum.DataBindings.Add(New System.Windows.Forms.Binding("Visible", My.MySettings.Default, "UseUitzendDatum", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.lbl_UitzendDatum.DataBindings.Add(New System.Windows.Forms.Binding("Visible", My.MySettings.Default, "UseUitzendDatum", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.lbl_UitzendDatum.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbl_UitzendDatum.Location = New System.Drawing.Point(338, 280)
         Me.lbl_UitzendDatum.Name = "lbl_UitzendDatum"
@@ -524,7 +524,7 @@ Partial Class frm_Main
         '
         'DTP_Uitzenddatum
         '
-        Me.DTP_Uitzenddatum.DataBindings.Add(New System.Windows.Forms.Binding("Visible", My.MySettings.Default, "UseUitzendDatum", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.DTP_Uitzenddatum.DataBindings.Add(New System.Windows.Forms.Binding("Visible", My.MySettings.Default, "UseUitzendDatum", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.DTP_Uitzenddatum.Location = New System.Drawing.Point(341, 299)
         Me.DTP_Uitzenddatum.Name = "DTP_Uitzenddatum"
         Me.DTP_Uitzenddatum.Size = New System.Drawing.Size(180, 21)
@@ -761,7 +761,9 @@ Partial Class frm_Main
         '
         'UD_Target
         '
-        Me.UD_Target.DataBindings.Add(New System.Windows.Forms.Binding("Enabled", My.MySettings.Default, "AutoGain", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        ' Enabled and Visible only follow the settings: under Mono a modal dialog disables the form,
+        ' and a binding that wrote back would store that in the settings.
+        Me.UD_Target.DataBindings.Add(New System.Windows.Forms.Binding("Enabled", My.MySettings.Default, "AutoGain", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.UD_Target.DataBindings.Add(New System.Windows.Forms.Binding("Value", My.MySettings.Default, "Rec_LevelTarget", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.UD_Target.Enabled = My.MySettings.Default.AutoGain
         Me.UD_Target.Location = New System.Drawing.Point(258, 25)
@@ -773,7 +775,7 @@ Partial Class frm_Main
         'UD_Min
         '
         Me.UD_Min.DataBindings.Add(New System.Windows.Forms.Binding("Value", My.MySettings.Default, "Rec_LevelLow", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.UD_Min.DataBindings.Add(New System.Windows.Forms.Binding("Enabled", My.MySettings.Default, "AutoGain", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.UD_Min.DataBindings.Add(New System.Windows.Forms.Binding("Enabled", My.MySettings.Default, "AutoGain", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.UD_Min.Enabled = My.MySettings.Default.AutoGain
         Me.UD_Min.Location = New System.Drawing.Point(258, 53)
         Me.UD_Min.Name = "UD_Min"
@@ -784,7 +786,7 @@ Partial Class frm_Main
         'UD_Versterking
         '
         Me.UD_Versterking.DataBindings.Add(New System.Windows.Forms.Binding("Value", My.MySettings.Default, "Versterking", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.UD_Versterking.DataBindings.Add(New System.Windows.Forms.Binding("Enabled", My.MySettings.Default, "AutoGain", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.UD_Versterking.DataBindings.Add(New System.Windows.Forms.Binding("Enabled", My.MySettings.Default, "AutoGain", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.UD_Versterking.Enabled = My.MySettings.Default.AutoGain
         Me.UD_Versterking.Location = New System.Drawing.Point(258, 83)
         Me.UD_Versterking.Name = "UD_Versterking"
@@ -844,7 +846,7 @@ Partial Class frm_Main
         '
         'UDThreshold
         '
-        Me.UDThreshold.DataBindings.Add(New System.Windows.Forms.Binding("Enabled", My.MySettings.Default, "UseAUtostart", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.UDThreshold.DataBindings.Add(New System.Windows.Forms.Binding("Enabled", My.MySettings.Default, "UseAUtostart", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.UDThreshold.DataBindings.Add(New System.Windows.Forms.Binding("Value", My.MySettings.Default, "SilenceThreshold", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.UDThreshold.Enabled = My.MySettings.Default.UseAUtostart
         Me.UDThreshold.Location = New System.Drawing.Point(87, 28)
@@ -856,7 +858,7 @@ Partial Class frm_Main
         '
         'UDSilenceLength
         '
-        Me.UDSilenceLength.DataBindings.Add(New System.Windows.Forms.Binding("Enabled", My.MySettings.Default, "UseAUtostart", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.UDSilenceLength.DataBindings.Add(New System.Windows.Forms.Binding("Enabled", My.MySettings.Default, "UseAUtostart", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.UDSilenceLength.DataBindings.Add(New System.Windows.Forms.Binding("Value", My.MySettings.Default, "SilenceLength", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.UDSilenceLength.Enabled = My.MySettings.Default.UseAUtostart
         Me.UDSilenceLength.Location = New System.Drawing.Point(87, 56)

@@ -11,6 +11,6 @@ CREATE TABLE tblItems (
 );
 INSERT INTO tblItems (Naam, Opt2Directory, Opt2VastNaamGedeelte, Opt2FormatGedeelte, Opt2VariabelNaamGedeelte) VALUES
     ('Ochtendshow', '/tmp/uitzendingen/ochtend', 'OCHTEND', '', 1),
-    ('Nieuws', '/tmp/uitzendingen/nieuws', 'NIEUWS', 'yyyyMMdd', 6),
+    ('Nieuws', '/tmp/uitzendingen/nieuws', 'NIEUWS', 'yyyyMMddHH', 6),
     ('Avondprogramma', '/tmp/uitzendingen/avond', 'AVOND', 'dd-MM-yy', 1),
     ('Weekend Special', '/tmp/uitzendingen/weekend', 'WEEKEND', '', 1);

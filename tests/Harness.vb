@@ -121,6 +121,28 @@ Module Harness
         End Using
     End Function
 
+    ''' <summary>Answers frm_Password once: the password, and for a change the new one twice.</summary>
+    Public Function PasswordAnswer(ParamArray texts As String()) As Func(Of Form, Boolean)
+        Return Function(f)
+                   Dim frm = TryCast(f, frm_Password)
+                   If frm Is Nothing Then Return False
+                   Handler = Nothing
+                   frm.txt_Paswoord.Text = texts(0)
+                   If texts.Length > 1 Then
+                       frm.txt_Nieuw.Text = texts(1)
+                       frm.txt_Herhaal.Text = texts(2)
+                   End If
+                   ' Posted, so that a message box that the click shows is answered by a later tick.
+                   frm.BeginInvoke(New Action(Sub() If frm.Wijzigen Then frm.cmd_Opslaan.PerformClick() Else frm.cmd_OK.PerformClick()))
+                   Return True
+               End Function
+    End Function
+
+    ''' <summary>Clicks a control as a user does, for those without PerformClick.</summary>
+    Public Sub UserClick(control As Control)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {EventArgs.Empty})
+    End Sub
+
     Public Sub Close(frm As frm_Main)
         frm.Dispose()
         Pump(50)

@@ -18,6 +18,39 @@ Namespace My
             End Get
         End Property
 
+        ' Mono's binding managers follow a data source only through "<setting>Changed" events, so
+        ' the settings that the forms bind raise one when they change.
+        Public Event AutoGainChanged As Global.System.EventHandler
+        Public Event DatabaseLocatieChanged As Global.System.EventHandler
+        Public Event LogDirChanged As Global.System.EventHandler
+        Public Event Rec_LevelLowChanged As Global.System.EventHandler
+        Public Event Rec_LevelTargetChanged As Global.System.EventHandler
+        Public Event SilenceLengthChanged As Global.System.EventHandler
+        Public Event SilenceThresholdChanged As Global.System.EventHandler
+        Public Event UitlegChanged As Global.System.EventHandler
+        Public Event UseAUtostartChanged As Global.System.EventHandler
+        Public Event UseUitzendDatumChanged As Global.System.EventHandler
+        Public Event VersterkingChanged As Global.System.EventHandler
+        Public Event VoorgrondChanged As Global.System.EventHandler
+
+        Protected Overrides Sub OnPropertyChanged(sender As Object, e As Global.System.ComponentModel.PropertyChangedEventArgs)
+            MyBase.OnPropertyChanged(sender, e)
+            Select Case e.PropertyName
+                Case "AutoGain" : RaiseEvent AutoGainChanged(Me, e)
+                Case "DatabaseLocatie" : RaiseEvent DatabaseLocatieChanged(Me, e)
+                Case "LogDir" : RaiseEvent LogDirChanged(Me, e)
+                Case "Rec_LevelLow" : RaiseEvent Rec_LevelLowChanged(Me, e)
+                Case "Rec_LevelTarget" : RaiseEvent Rec_LevelTargetChanged(Me, e)
+                Case "SilenceLength" : RaiseEvent SilenceLengthChanged(Me, e)
+                Case "SilenceThreshold" : RaiseEvent SilenceThresholdChanged(Me, e)
+                Case "Uitleg" : RaiseEvent UitlegChanged(Me, e)
+                Case "UseAUtostart" : RaiseEvent UseAUtostartChanged(Me, e)
+                Case "UseUitzendDatum" : RaiseEvent UseUitzendDatumChanged(Me, e)
+                Case "Versterking" : RaiseEvent VersterkingChanged(Me, e)
+                Case "Voorgrond" : RaiseEvent VoorgrondChanged(Me, e)
+            End Select
+        End Sub
+
         <Global.System.Configuration.UserScopedSettingAttribute(), _
          Global.System.Configuration.DefaultSettingValueAttribute("")> _
         Public Property DatabaseLocatie() As String

@@ -1,0 +1,74 @@
+Imports Programma_Recorder
+
+Public Class SettingsTests
+    <Fact>
+    Public Sub SettingsPanel_OpensWithoutAskingWhileThePasswordIsTheDefault()
+        Dim frm = StartMain()
+        Try
+            frm.InstellingenToolStripMenuItem.PerformClick()
+            Assert.False(frm.SplitContainer1.Panel2Collapsed)
+            Assert.Equal(640, frm.Height)
+            Assert.False(Shown("frm_Password"))
+            frm.InstellingenToolStripMenuItem.PerformClick()
+            Assert.True(frm.SplitContainer1.Panel2Collapsed)
+            Assert.Equal(450, frm.Height)
+        Finally
+            Close(frm)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ChangePassword_StoresItsHash_ThenTheSettingsPanelRefusesAWrongOne()
+        Dim frm = StartMain()
+        Try
+            Handler = PasswordAnswer("PreRecorder", "geheim", "geheim")
+            frm.PaswoordToolStripMenuItem.PerformClick()
+            Assert.Equal(HashData("geheim"), Settings.pwdSettings)
+            Handler = PasswordAnswer("fout")
+            frm.InstellingenToolStripMenuItem.PerformClick()
+            Assert.True(Shown("U heeft een verkeerd Paswoord ingevoerd"))
+            Assert.False(frm.InstellingenToolStripMenuItem.Checked)
+            Assert.True(frm.SplitContainer1.Panel2Collapsed)
+            Handler = PasswordAnswer("geheim")
+            frm.InstellingenToolStripMenuItem.PerformClick()
+            Assert.False(frm.SplitContainer1.Panel2Collapsed)
+        Finally
+            Close(frm)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ChangePassword_WithAWrongCurrentOrUnequalNewOnes_ChangesNothing()
+        Dim frm = StartMain()
+        Try
+            Dim sHash As String = Settings.pwdSettings
+            Handler = PasswordAnswer("fout", "geheim", "geheim")
+            frm.PaswoordToolStripMenuItem.PerformClick()
+            Assert.True(Shown("U heeft een verkeerd Paswoord ingevoerd"))
+            Handler = PasswordAnswer("PreRecorder", "geheim", "anders")
+            frm.PaswoordToolStripMenuItem.PerformClick()
+            Assert.True(Shown("niet gelijk"))
+            Assert.Equal(sHash, Settings.pwdSettings)
+        Finally
+            Close(frm)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Menus_OnTopStopWarningAndWindowSizeToggle()
+        Dim frm = StartMain()
+        Try
+            frm.ProgrammaOpDeVoorgrondToolStripMenuItem.PerformClick()
+            Assert.False(Settings.Voorgrond)
+            Assert.False(frm.TopMost)
+            frm.WaarschuwingBijStopToolStripMenuItem.PerformClick()
+            Assert.False(Settings.WarningOnStop)
+            frm.but_MinMax.PerformClick()
+            Assert.Equal(New Size(350, 360), frm.Size)
+            frm.but_MinMax.PerformClick()
+            Assert.Equal(900, frm.Width)
+        Finally
+            Close(frm)
+        End Try
+    End Sub
+End Class
