@@ -443,9 +443,7 @@ DoNewEvaluation:
     End Sub
 
     Private Sub AboutToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AboutToolStripMenuItem.Click
-        If My.Forms.AboutBox1 Is Nothing Then
-            My.Forms.AboutBox1.Show()
-        End If
+        My.Forms.AboutBox1.Show()
     End Sub
     ''' <summary>
     ''' Cancelling keeps a previously saved LogDir. With none saved, the application exits.

@@ -123,9 +123,10 @@ Partial Public Class frm_Main
 
     Private Sub ErrorLogToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ErrorLogToolStripMenuItem.Click
         Try
-            ' Process.Start opens the log with the program associated with its extension.
+            ' The desktop's opener (xdg-open) opens the log with the program for its type; Mono's
+            ' Process.Start of a document does not start it here.
             If IO.File.Exists(My.Application.Info.DirectoryPath & "\Programma Recorder.log") Then
-                Process.Start(My.Application.Info.DirectoryPath & "\Programma Recorder.log")
+                Process.Start("xdg-open", """" & My.Application.Info.DirectoryPath & "/Programma Recorder.log""")
             Else
                 MessageBox.Show("Er zijn nog geen errors opgeslagen.", "Error Log", MessageBoxButtons.OK, MessageBoxIcon.Information)
             End If
@@ -135,7 +136,7 @@ Partial Public Class frm_Main
     End Sub
 
     Private Sub HistoryToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles HistoryToolStripMenuItem.Click
-        Process.Start(My.Application.Info.DirectoryPath & "\History.txt")
+        Process.Start("xdg-open", """" & My.Application.Info.DirectoryPath & "/History.txt""")
     End Sub
 
     Private Sub But_CarmenDir_Click(sender As Object, e As EventArgs) Handles But_CarmenDir.Click
