@@ -43,7 +43,11 @@ Module Harness
     End Function
 
     Public Sub ResetSettings()
-        Settings.Reset()
+        ' As on a first start: no saved settings, every setting at its default.
+        For Each sFile In Directory.GetFiles(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "user.config", SearchOption.AllDirectories)
+            If sFile.Contains("ProgrammaRecorder.Tests") Then File.Delete(sFile)
+        Next
+        Settings.Reload()
         Settings.DatabaseLocatie = NewDatabase()
         Settings.LogDir = NewFolder()
         Settings.Save()

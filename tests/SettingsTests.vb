@@ -71,4 +71,20 @@ Public Class SettingsTests
             Close(frm)
         End Try
     End Sub
+
+    <Fact>
+    Public Sub Settings_AreKeptForTheNextStart()
+        Dim frm = StartMain()
+        Try
+            frm.UD_Versterking.Value = 40
+            frm.WaarschuwingBijStopToolStripMenuItem.PerformClick()
+            Dim kept As New Programma_Recorder.My.MySettings()
+            Assert.False(kept.WarningOnStop)
+            Assert.Equal(40D, kept.Versterking)
+            Assert.Equal("128", kept.BitRate)
+            Assert.Equal(HashData("PreRecorder"), kept.pwdSettings)
+        Finally
+            Close(frm)
+        End Try
+    End Sub
 End Class

@@ -51,6 +51,15 @@ Namespace My
             End Select
         End Sub
 
+        ' Mono writes a setting that was only read, not changed, as an empty value, which the next
+        ' start reads back; setting each loaded value again makes it write the value itself.
+        Public Overrides Sub Save()
+            For Each value As Global.System.Configuration.SettingsPropertyValue In Me.PropertyValues
+                value.PropertyValue = value.PropertyValue
+            Next
+            MyBase.Save()
+        End Sub
+
         <Global.System.Configuration.UserScopedSettingAttribute(), _
          Global.System.Configuration.DefaultSettingValueAttribute("")> _
         Public Property DatabaseLocatie() As String
