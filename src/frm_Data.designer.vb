@@ -58,7 +58,7 @@ Partial Class frm_Data
         '
         'TblItemsDataGridView
         '
-        Me.TblItemsDataGridView.DataSource = Me.TblItemsBindingSource
+        Me.TblItemsDataGridView.AllowUserToAddRows = False
         Me.TblItemsDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.TblItemsDataGridView.Location = New System.Drawing.Point(0, 25)
         Me.TblItemsDataGridView.Name = "TblItemsDataGridView"

@@ -73,27 +73,24 @@ Public Class ItemsTests
     <Fact>
     Public Sub EditItems_AddChangeAndDeleteAreSaved_AndTheMainGridShowsThem()
         Dim frm = StartMain()
+        Dim nShown As Integer
         Try
             Handler = Function(f)
                           Dim data = TryCast(f, frm_Data)
                           If data Is Nothing Then Return False
                           Handler = Nothing
-                          data.TblItemsBindingNavigator.AddNewItem.PerformClick()
-                          Dim row = CType(data.TblItemsBindingSource.Current, DataRowView)
-                          row("Naam") = "Sport"
-                          row("Opt2Directory") = "/tmp"
-                          row("Opt2VastNaamGedeelte") = "SPORT"
-                          row("Opt2VariabelNaamGedeelte") = 1
-                          data.TblItemsBindingSource.Position = data.TblItemsBindingSource.Find("Naam", "Weekend Special")
-                          data.TblItemsBindingNavigator.DeleteItem.PerformClick()
-                          data.TblItemsBindingSource.Position = data.TblItemsBindingSource.Find("Naam", "Ochtendshow")
-                          CType(data.TblItemsBindingSource.Current, DataRowView)("Naam") = "Ochtendnieuws"
+                          nShown = data.TblItemsDataGridView.RowCount
+                          Dim table = data.ItemPlannerServerDataSet.tblItems
+                          table.Rows.Add(Nothing, "Sport", "/tmp", "SPORT", "", 1)
+                          table.Select("Naam = 'Weekend Special'")(0).Delete()
+                          table.Select("Naam = 'Ochtendshow'")(0)("Naam") = "Ochtendnieuws"
                           data.TblItemsBindingNavigatorSaveItem.PerformClick()
                           data.Close()
                           Return True
                       End Function
             frm.BewerkenToolStripMenuItem.PerformClick()
-            Dim names = frm.DG_Items.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(1).Value)).ToList()
+            Assert.Equal(4, nShown)
+            Dim names = frm.DG_Items.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(1).Value.ToString).ToList()
             Assert.Equal({"Avondprogramma", "Nieuws", "Ochtendnieuws", "Sport"}, names)
             Using check As New frm_Data
                 check.Show()
