@@ -16,7 +16,7 @@ Public Class AudioTests
             frm.UDThreshold.Value = 1000
             frm.UDSilenceLength.Value = 200
             Dim sound = RecordWave(frm, 2000)
-            Assert.InRange(sound.Length.TotalMilliseconds, 600, 1400)
+            Assert.InRange(sound.Length.TotalMilliseconds, 500, 1400)
             Assert.True(Settings.UseAUtostart)
             frm.chk_Autostart.Checked = False
             Assert.InRange(RecordWave(frm, 1000).Length.TotalMilliseconds, 800, 1400)

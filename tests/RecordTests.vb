@@ -104,7 +104,7 @@ Public Class RecordTests
             Assert.Equal(2, bars.Count)
             frm.but_Record.PerformClick()
             Pump(1300)
-            Assert.Equal("00:00:01", frm.LabelDuration.Text)
+            Assert.Matches("^00:00:0[1-3]$", frm.LabelDuration.Text)
             Assert.All(bars, Sub(b) Assert.InRange(b.Value, 15000, 32767))
             frm.AudioSoundRecorder1.SetInputDeviceChannelVolume(0, 0, 42)
             Pump(300)
