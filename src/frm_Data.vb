@@ -8,8 +8,8 @@ Public Class frm_Data
         Try
             TblItemsTableAdapter.Connection.ConnectionString = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & My.Settings.DatabaseLocatie & "ItemPlannerServer.mdb"
             TblItemsTableAdapter.Fill(ItemPlannerServerDataSet.tblItems)
-            ' Bound after the fill: under Mono a grid that can add rows shows only its new row when
-            ' the rows arrive after it was bound.
+            ' Bound after the fill: under Mono a grid that was bound before its rows arrived does
+            ' not show them.
             TblItemsDataGridView.DataSource = TblItemsBindingSource
         Catch ex As Exception
             My.Application.Log.WriteEntry(Now & " -- " & TypeName(Me) & " " & ex.Message.ToString & " " & ex.StackTrace)
