@@ -1079,6 +1079,9 @@ Partial Class frm_Main
         'lbl_CarmenDir
         '
         Me.lbl_CarmenDir.AutoSize = True
+        ' Under Mono the GDI text of the two 15 pixel high folder labels does not fit inside their
+        ' Fixed3D border and is not drawn; the compatible (GDI+) rendering draws it.
+        Me.lbl_CarmenDir.UseCompatibleTextRendering = True
         Me.lbl_CarmenDir.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl_CarmenDir.DataBindings.Add(New System.Windows.Forms.Binding("Text", My.MySettings.Default, "DatabaseLocatie", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.lbl_CarmenDir.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -1092,6 +1095,7 @@ Partial Class frm_Main
         'lbl_OpnameDir
         '
         Me.lbl_OpnameDir.AutoSize = True
+        Me.lbl_OpnameDir.UseCompatibleTextRendering = True
         Me.lbl_OpnameDir.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl_OpnameDir.DataBindings.Add(New System.Windows.Forms.Binding("Text", My.MySettings.Default, "LogDir", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.lbl_OpnameDir.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))

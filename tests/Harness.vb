@@ -60,6 +60,8 @@ Module Harness
     ''' <summary>Opens frm_Main as the program does, on settings reset to a fresh database.</summary>
     Public Function StartMain(Optional bReset As Boolean = True) As frm_Main
         If bReset Then ResetSettings()
+        ' As the application framework does before it makes the main form: text is drawn with GDI.
+        Application.SetCompatibleTextRenderingDefault(False)
         Dim frm As New frm_Main
         frm.Show()
         Pump(100)

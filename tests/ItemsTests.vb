@@ -46,6 +46,15 @@ Public Class ItemsTests
             Answer = DialogResult.OK
             frm.But_CarmenDir.PerformClick()
             Assert.Equal(sOther & "\", frm.lbl_CarmenDir.Text)
+            ' The label draws its folder on the screen: some of its pixels are the dark blue of its text.
+            Pump(300)
+            Using bmp As New Bitmap(frm.lbl_CarmenDir.Width, frm.lbl_CarmenDir.Height)
+                Using g = Graphics.FromImage(bmp)
+                    g.CopyFromScreen(frm.lbl_CarmenDir.PointToScreen(Point.Empty), Point.Empty, bmp.Size)
+                End Using
+                Dim colours = From x In Enumerable.Range(0, bmp.Width) From y In Enumerable.Range(0, bmp.Height) Select bmp.GetPixel(x, y)
+                Assert.Contains(colours, Function(c) CInt(c.B) - c.R > 60)
+            End Using
             Assert.Equal(1, frm.DG_Items.RowCount)
         Finally
             Close(frm)
