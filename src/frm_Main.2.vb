@@ -314,7 +314,7 @@ DoNewEvaluation:
             ToolStripStatusLabel1.Text = String.Empty
             ' Lets pending messages run before the finished file is touched.
             Application.DoEvents()
-            If Not lbl_ProgrammaNaam.Equals(lbl_ProgrammaNaam2.Text) Then
+            If Not lbl_ProgrammaNaam.Text.Equals(lbl_ProgrammaNaam2.Text) Then
                 ' If the user declines to overwrite, the destination still exists. File.Move then
                 ' throws, and the recording stays in the local directory with the error message
                 ' below.
@@ -334,6 +334,8 @@ DoNewEvaluation:
                 Finally
                     Blokkeer(False)
                 End Try
+            Else
+                Blokkeer(False)
             End If
             ' Reloads the items after every stop so the list reflects the shared database.
             TblItemsTableAdapter.Fill(Me.ItemPlannerServerDataSet.tblItems)

@@ -90,6 +90,14 @@ Public Class RecordTests
             Answer = DialogResult.Yes
             Record(frm, 300)
             Assert.NotEqual("oud", File.ReadAllText(sDestination))
+            ' The recording folder is the item's own folder: the file stays there, without questions.
+            Settings.LogDir = CStr(frm.DG_Items.Rows(1).Cells(2).Value)
+            SelectItem(frm, "Nieuws")
+            Dialogs.Clear()
+            sDestination = Record(frm, 300)
+            Assert.True(File.Exists(sDestination))
+            Assert.Empty(Dialogs)
+            Assert.True(frm.StartRecordToolStripMenuItem.Enabled)
         Finally
             Close(frm)
         End Try
