@@ -274,7 +274,7 @@ DoNewEvaluation:
             AudioSoundRecorder1.EncodeFormats.ResampleCustomFrequency = 44100
             AudioSoundRecorder1.EncodeFormats.ResampleCustomChannels = 2
             ' The UpDown values are converted to Short, so they must stay within -32768..32767.
-            AudioSoundRecorder1.GetAutoGainControllerSettings(CShort(CInt(UD_Target.Value)), CShort(CInt(UD_Min.Value)), CShort(CInt(UD_Versterking.Value)), 100)
+            AudioSoundRecorder1.SetAutoGainControllerSettings(CShort(CInt(UD_Target.Value)), CShort(CInt(UD_Min.Value)), CShort(CInt(UD_Versterking.Value)), 100)
             AudioSoundRecorder1.EnableAutoGainController(chk_AutoGain.Checked)
             ' Needs a selected row. If none is selected this throws, and the Catch keeps the idle
             ' button state.

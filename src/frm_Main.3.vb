@@ -263,7 +263,7 @@ Partial Public Class frm_Main
 
     Private Sub UD_Versterking_ValueChanged(sender As Object, e As EventArgs)
         Try
-            AudioSoundRecorder1.GetAutoGainControllerSettings(Convert.ToInt32(UD_Target.Value), Convert.ToInt32(UD_Min.Value), Convert.ToInt32(UD_Versterking.Value), 100)
+            AudioSoundRecorder1.SetAutoGainControllerSettings(Convert.ToInt32(UD_Target.Value), Convert.ToInt32(UD_Min.Value), Convert.ToInt32(UD_Versterking.Value), 100)
         Catch ex As Exception
             My.Application.Log.WriteException(ex, TraceEventType.Error, ex.StackTrace)
         End Try
@@ -271,7 +271,7 @@ Partial Public Class frm_Main
 
     Private Sub UD_Min_ValueChanged(sender As Object, e As EventArgs)
         Try
-            AudioSoundRecorder1.GetAutoGainControllerSettings(Convert.ToInt32(UD_Target.Value), Convert.ToInt32(UD_Min.Value), Convert.ToInt32(UD_Versterking.Value), 100)
+            AudioSoundRecorder1.SetAutoGainControllerSettings(Convert.ToInt32(UD_Target.Value), Convert.ToInt32(UD_Min.Value), Convert.ToInt32(UD_Versterking.Value), 100)
         Catch ex As Exception
             My.Application.Log.WriteException(ex, TraceEventType.Error, ex.StackTrace)
         End Try
@@ -281,7 +281,7 @@ Partial Public Class frm_Main
         Try
             ' Convert.ToInt32 rounds a fractional Decimal to the nearest integer, with ties going
             ' to the even number, so 2.5 becomes 2 and 3.5 becomes 4.
-            AudioSoundRecorder1.GetAutoGainControllerSettings(Convert.ToInt32(UD_Target.Value), Convert.ToInt32(UD_Min.Value), Convert.ToInt32(UD_Versterking.Value), 100)
+            AudioSoundRecorder1.SetAutoGainControllerSettings(Convert.ToInt32(UD_Target.Value), Convert.ToInt32(UD_Min.Value), Convert.ToInt32(UD_Versterking.Value), 100)
         Catch ex As Exception
             My.Application.Log.WriteException(ex, TraceEventType.Error, ex.StackTrace)
         End Try
@@ -298,11 +298,11 @@ Partial Public Class frm_Main
     Private Sub UD_Min_ValueChanged_1(sender As Object, e As EventArgs) Handles UD_Min.ValueChanged
         ' All three control values and the fixed 100 are passed on each change, so the call always
         ' sees the current combination, not just the control that changed.
-        AudioSoundRecorder1.GetAutoGainControllerSettings(UD_Target.Value, UD_Min.Value, UD_Versterking.Value, 100)
+        AudioSoundRecorder1.SetAutoGainControllerSettings(UD_Target.Value, UD_Min.Value, UD_Versterking.Value, 100)
     End Sub
 
     Private Sub UD_Versterking_ValueChanged_1(sender As Object, e As EventArgs) Handles UD_Versterking.ValueChanged
-        AudioSoundRecorder1.GetAutoGainControllerSettings(UD_Target.Value, UD_Min.Value, UD_Versterking.Value, 100)
+        AudioSoundRecorder1.SetAutoGainControllerSettings(UD_Target.Value, UD_Min.Value, UD_Versterking.Value, 100)
     End Sub
 
     Private Sub UDSilenceLength_ValueChanged(sender As Object, e As EventArgs) Handles UDSilenceLength.ValueChanged

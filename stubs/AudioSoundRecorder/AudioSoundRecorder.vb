@@ -145,7 +145,7 @@ Public Class AudioSoundRecorder
     ''' Sets the auto gain: audio above nMinLevel percent of full scale is raised towards nTarget
     ''' percent, by at most nGain percent. The percentages are of nScale.
     ''' </summary>
-    Public Sub GetAutoGainControllerSettings(nTarget As Integer, nMinLevel As Integer, nGain As Integer, nScale As Integer)
+    Public Sub SetAutoGainControllerSettings(nTarget As Integer, nMinLevel As Integer, nGain As Integer, nScale As Integer)
         m_nGainTarget = nTarget * 100 \ nScale
         m_nGainMinLevel = nMinLevel * 100 \ nScale
         m_nGainMax = nGain * 100 \ nScale
