@@ -1,5 +1,9 @@
 Imports AudioSoundRecorder.Soundcard
 Imports System.Security.Permissions
+Imports System.IO.Path
+Imports System.Data.OleDb
+Imports System.Security.Cryptography
+Imports AudioSoundRecorder
 
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class frm_Main
