@@ -12,7 +12,7 @@ Public Class frm_Data
             ' not show them.
             TblItemsDataGridView.DataSource = TblItemsBindingSource
         Catch ex As Exception
-            My.Application.Log.WriteEntry(Now & " -- " & TypeName(Me) & " " & ex.Message.ToString & " " & ex.StackTrace)
+            My.Application.Log.WriteEntry(Now & " -- " & TypeName(Me) & " " & ex.Message & " " & ex.StackTrace)
         End Try
     End Sub
 

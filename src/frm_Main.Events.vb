@@ -82,7 +82,7 @@ Partial Public Class frm_Main
             ' they are now stored.
             Me.TblItemsTableAdapter.Fill(Me.ItemPlannerServerDataSet.tblItems)
         Catch ex As Exception
-            My.Application.Log.WriteEntry(CStr(Now) & " -- " & TypeName(Me) & " " & ex.Message.ToString & " " & ex.StackTrace)
+            My.Application.Log.WriteEntry(Now & " -- " & TypeName(Me) & " " & ex.Message & " " & ex.StackTrace)
         End Try
 
     End Sub

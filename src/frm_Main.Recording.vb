@@ -70,12 +70,12 @@ Partial Public Class frm_Main
             cmb_DevInput.Items.Clear()
             Dim nCnt As Integer = 0
             For nCnt = 0 To AudioSoundRecorder1.GetInputDevicesCount - 1
-                cmb_DevInput.Items.Add(AudioSoundRecorder1.GetInputDeviceDesc(CShort(nCnt)).ToString)
+                cmb_DevInput.Items.Add(AudioSoundRecorder1.GetInputDeviceDesc(CShort(nCnt)))
             Next
             ' Settings.Source must be a valid index into the device list just built. Otherwise
             ' this throws, and the outer Catch skips the rest of Load, including the licence
             ' check.
-            cmb_DevInput.SelectedIndex = CInt(My.Settings.Source)
+            cmb_DevInput.SelectedIndex = My.Settings.Source
             m_nCurrInputDevice = My.Settings.Source
             cmb_DevInput.SelectedIndex = m_nCurrInputDevice
 
@@ -157,7 +157,7 @@ DoNewEvaluation:
         Catch ex As Exception
             ' Any failure in Load is only logged. The form stays open with whatever was set up to
             ' that point.
-            My.Application.Log.WriteEntry(Now & " -- " & TypeName(Me) & " " & ex.Message.ToString & " " & ex.StackTrace)
+            My.Application.Log.WriteEntry(Now & " -- " & TypeName(Me) & " " & ex.Message & " " & ex.StackTrace)
         End Try
     End Sub
 
@@ -242,7 +242,7 @@ DoNewEvaluation:
                 lbl_ProgrammaNaam2.Visible = Not sAFile.Equals(sBFile)
             End If
         Catch ex As Exception
-            My.Application.Log.WriteEntry(Now & " -- " & TypeName(Me) & " " & ex.Message.ToString & " " & ex.StackTrace)
+            My.Application.Log.WriteEntry(Now & " -- " & TypeName(Me) & " " & ex.Message & " " & ex.StackTrace)
         End Try
     End Sub
 
@@ -274,11 +274,11 @@ DoNewEvaluation:
             AudioSoundRecorder1.EncodeFormats.ResampleCustomFrequency = 44100
             AudioSoundRecorder1.EncodeFormats.ResampleCustomChannels = 2
             ' The UpDown values are converted to Short, so they must stay within -32768..32767.
-            AudioSoundRecorder1.SetAutoGainControllerSettings(CShort(CInt(UD_Target.Value)), CShort(CInt(UD_Min.Value)), CShort(CInt(UD_Versterking.Value)), 100)
+            AudioSoundRecorder1.SetAutoGainControllerSettings(CShort(UD_Target.Value), CShort(UD_Min.Value), CShort(UD_Versterking.Value), 100)
             AudioSoundRecorder1.EnableAutoGainController(chk_AutoGain.Checked)
             ' Needs a selected row. If none is selected this throws, and the Catch keeps the idle
             ' button state.
-            AudioSoundRecorder1.TagInfoAddToRecSession("Uitzend Datum: " & DTP_Uitzenddatum.Value.ToString, DG_Items.SelectedCells(1).Value.ToString, "ROnAR Pre Recorder " & Application.ProductVersion.ToString, Now.Year)
+            AudioSoundRecorder1.TagInfoAddToRecSession("Uitzend Datum: " & DTP_Uitzenddatum.Value.ToString, DG_Items.SelectedCells(1).Value.ToString, "ROnAR Pre Recorder " & Application.ProductVersion, Now.Year)
             ' If this throws, flgRecord stays False and the form can still be closed.
             AudioSoundRecorder1.StartFromInputDevice(sFile)
 
@@ -289,7 +289,7 @@ DoNewEvaluation:
             flgRecord = True
             Blokkeer(True)
         Catch ex As Exception
-            My.Application.Log.WriteEntry(Now & " -- " & TypeName(Me) & " " & ex.Message.ToString & " " & ex.StackTrace)
+            My.Application.Log.WriteEntry(Now & " -- " & TypeName(Me) & " " & ex.Message & " " & ex.StackTrace)
             Blokkeer(False)
         End Try
     End Sub
@@ -361,7 +361,7 @@ DoNewEvaluation:
             cmb_DevSource.Items.Clear()
             nChannelCount = AudioSoundRecorder1.GetInputDeviceChannelsCount(m_nCurrInputDevice)
             For nCnt = 0 To nChannelCount - 1
-                sDesc = AudioSoundRecorder1.GetInputDeviceChannelDesc(m_nCurrInputDevice, CShort(nCnt))
+                sDesc = AudioSoundRecorder1.GetInputDeviceChannelDesc(m_nCurrInputDevice, nCnt)
                 cmb_DevSource.Items.Add(sDesc)
             Next
             m_nCurrInputChannel = AudioSoundRecorder1.GetInputDeviceChannelDefault(m_nCurrInputDevice)
@@ -373,13 +373,13 @@ DoNewEvaluation:
                 cmb_DevSource.SelectedIndex = My.Settings.Line
             End If
         Catch ex As Exception
-            My.Application.Log.WriteEntry(Now & " -- " & TypeName(Me) & " " & ex.Message.ToString & " " & ex.StackTrace)
+            My.Application.Log.WriteEntry(Now & " -- " & TypeName(Me) & " " & ex.Message & " " & ex.StackTrace)
         End Try
     End Sub
 
     Private Sub cmb_DevInput_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmb_DevInput.SelectedIndexChanged
         Try
-            Dim nIndex As Short = CShort(Fix(cmb_DevInput.SelectedIndex))
+            Dim nIndex As Short = CShort(cmb_DevInput.SelectedIndex)
             Dim nErr As enumErrorCodes = AudioSoundRecorder1.ChangeInputDevice(nIndex)
             ' Zero means the device switch succeeded. Only then are the device, its channels and
             ' the saved Source updated.
@@ -396,7 +396,7 @@ DoNewEvaluation:
             Me.TrackBar1.Value = AudioSoundRecorder1.GetInputDeviceChannelVolume(m_nCurrInputDevice, m_nCurrInputChannel)
             My.Settings.Save()
         Catch ex As Exception
-            My.Application.Log.WriteEntry(Now & " -- " & TypeName(Me) & " " & ex.Message.ToString & " " & ex.StackTrace)
+            My.Application.Log.WriteEntry(Now & " -- " & TypeName(Me) & " " & ex.Message & " " & ex.StackTrace)
         End Try
     End Sub
 
@@ -410,7 +410,7 @@ DoNewEvaluation:
     Private Sub TrackBar1_Scroll(sender As Object, e As EventArgs) Handles TrackBar1.Scroll
         ' Uses the saved Source and Line. The combo handlers keep them equal to the current device
         ' and channel.
-        AudioSoundRecorder1.SetInputDeviceChannelVolume(My.Settings.Source, My.Settings.Line, CShort(Fix(TrackBar1.Value)))
+        AudioSoundRecorder1.SetInputDeviceChannelVolume(My.Settings.Source, My.Settings.Line, CShort(TrackBar1.Value))
         ToolTip1.SetToolTip(TrackBar1, TrackBar1.Value.ToString)
     End Sub
 
@@ -439,7 +439,7 @@ DoNewEvaluation:
             AudioSoundRecorder1.SetInputDeviceChannelDefault(m_nCurrInputDevice, m_nCurrInputChannel)
             My.Settings.Line = m_nCurrInputChannel
         Catch ex As Exception
-            My.Application.Log.WriteEntry(Now & " -- " & TypeName(Me) & " " & ex.Message.ToString & " " & ex.StackTrace)
+            My.Application.Log.WriteEntry(Now & " -- " & TypeName(Me) & " " & ex.Message & " " & ex.StackTrace)
         End Try
         My.Settings.Save()
     End Sub
@@ -467,7 +467,7 @@ DoNewEvaluation:
             ' The local path depends on LogDir, so the filename labels are rebuilt.
             Naam_Change(but_Logdir, New EventArgs) 'filenaam aanpassen
         Catch ex As Exception
-            My.Application.Log.WriteEntry(Now & " -- " & TypeName(Me) & " " & ex.Message.ToString & " " & ex.StackTrace)
+            My.Application.Log.WriteEntry(Now & " -- " & TypeName(Me) & " " & ex.Message & " " & ex.StackTrace)
         End Try
     End Sub
     Sub SetCarmenDir()
@@ -500,7 +500,7 @@ DoNewEvaluation:
             TblItemsTableAdapter.Fill(Me.ItemPlannerServerDataSet.tblItems)
 
         Catch ex As Exception
-            My.Application.Log.WriteEntry(Now & " -- " & TypeName(Me) & " " & ex.Message.ToString & " " & ex.StackTrace)
+            My.Application.Log.WriteEntry(Now & " -- " & TypeName(Me) & " " & ex.Message & " " & ex.StackTrace)
         End Try
     End Sub
 
