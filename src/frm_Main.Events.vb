@@ -3,25 +3,19 @@ Imports AudioSoundRecorder
 Partial Public Class frm_Main
     Inherits System.Windows.Forms.Form
 
-    'Required by the Windows Form Designer
-
-
     Private Sub InstellingenToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles InstellingenToolStripMenuItem.Click
         If InstellingenToolStripMenuItem.Checked Then
             ' The password prompt is skipped only when the stored hash equals the hash of this
             ' fixed text; any other stored value requires the dialog first.
             If My.Settings.pwdSettings <> HashData("PreRecorder") Then
-                Dim Paswoord = New frm_Password
                 frm_Password.Wijzigen = False
                 If frm_Password.ShowDialog(Me) = Windows.Forms.DialogResult.Cancel Then
                     MessageBox.Show("U heeft een verkeerd Paswoord ingevoerd", "Foutief Paswoord", MessageBoxButtons.OK, MessageBoxIcon.Error)
-                    Paswoord.Dispose()
                     ' The check is undone so the menu does not show as enabled after access was
                     ' refused. Exit Sub also skips Vergroot.
                     InstellingenToolStripMenuItem.CheckState = CheckState.Unchecked
                     Exit Sub
                 End If
-                Paswoord.Dispose()
             End If
         Else
         End If
@@ -66,14 +60,11 @@ Partial Public Class frm_Main
     Private Sub BewerkenToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles BewerkenToolStripMenuItem.Click
         Try
             If My.Settings.pwdSettings <> HashData("PreRecorder") Then
-                Dim Paswoord = New frm_Password
                 frm_Password.Wijzigen = False
                 If frm_Password.ShowDialog(Me) = Windows.Forms.DialogResult.Cancel Then
                     MessageBox.Show("U heeft een verkeerd Paswoord ingevoerd", "Foutief Paswoord", MessageBoxButtons.OK, MessageBoxIcon.Error)
-                    Paswoord.Dispose()
                     Exit Sub
                 End If
-                Paswoord.Dispose()
             End If
 
             Dim frm As New frm_Data

@@ -473,8 +473,7 @@ DoNewEvaluation:
     Sub SetCarmenDir()
         Try
             FolderBrowserDialog1.ShowNewFolderButton = False
-            Dim s As String = String.Empty
-            s = "Selecteer de "
+            Dim s As String = "Selecteer de "
             ' "Carmen" appears in the prompt only when the Carmen mode is on.
             If Not My.Settings.NoUseforCarmen Then s &= "Carmen "
             s &= "Directory waar de ItemPlanner database staat"
