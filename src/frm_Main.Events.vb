@@ -89,7 +89,7 @@ Partial Public Class frm_Main
     ''' This is bound to Click, not CheckedChanged, so only a user click saves settings and rebuilds
     ''' the name; setting Checked from code triggers nothing here.
     ''' </summary>
-    Private Sub chkUseUitzendDatum_CheckedChanged(sender As Object, e As EventArgs) Handles chkUseUitzendDatum.Click
+    Private Sub chkUseUitzendDatum_Click(sender As Object, e As EventArgs) Handles chkUseUitzendDatum.Click
         My.Settings.Save()
         Naam_Change(chkUseUitzendDatum, New EventArgs)
     End Sub
@@ -102,7 +102,7 @@ Partial Public Class frm_Main
     ''' This is bound to Click, so setting Checked from code does not store AudioMP3. The setting is
     ''' saved before Naam_Change so the name is built from the new format.
     ''' </summary>
-    Private Sub RB_AudioTypeMP3_CheckedChanged(sender As Object, e As EventArgs) Handles RB_AudioTypeMP3.Click, RB_AudioTypeWave.Click
+    Private Sub RB_AudioType_Click(sender As Object, e As EventArgs) Handles RB_AudioTypeMP3.Click, RB_AudioTypeWave.Click
         Try
             My.Settings.AudioMP3 = RB_AudioTypeMP3.Checked
             My.Settings.Save()
@@ -199,7 +199,7 @@ Partial Public Class frm_Main
     End Sub
 
 
-    Private Sub audioSoundRecorder1_audioDuration(sender As Object, e As AudioSoundRecorder.RecordingDurationEventArgs) Handles AudioSoundRecorder1.RecordingDuration
+    Private Sub audioSoundRecorder1_RecordingDuration(sender As Object, e As AudioSoundRecorder.RecordingDurationEventArgs) Handles AudioSoundRecorder1.RecordingDuration
         LabelDuration.Text = AudioSoundRecorder1.GetFormattedTime(e.nDuration, False, True)
     End Sub
 #End Region

@@ -152,8 +152,8 @@ DoNewEvaluation:
             ProgrammaOpDeVoorgrondToolStripMenuItem.Checked = My.Settings.Voorgrond
             ' The main form is shown first so that the splash dialog appears over it.
             Show()
-            Dim dumFrm As New frm_Splash
-            dumFrm.ShowDialog()
+            Dim Splash As New frm_Splash
+            Splash.ShowDialog()
         Catch ex As Exception
             ' Any failure in Load is only logged. The form stays open with whatever was set up to
             ' that point.
@@ -174,29 +174,29 @@ DoNewEvaluation:
     End Sub
 
     ''' <summary>
-    ''' Builds two paths for the selected item. sAFile is the local recording in LogDir. sBFile is
-    ''' the destination, whose folder is taken from column 2. Both end in the column 3 name, then a
-    ''' date suffix, an optional hour and the extension.
+    ''' Builds two paths for the selected item. sLocalFile is the local recording in LogDir.
+    ''' sDestinationFile is the destination, whose folder is taken from column 2. Both end in the
+    ''' column 3 name, then a date suffix, an optional hour and the extension.
     ''' </summary>
     Private Sub Naam_Change(sender As Object, e As EventArgs) Handles DG_Items.SelectionChanged, DTP_Uitzenddatum.ValueChanged, chkUseUitzendDatum.CheckedChanged, cmb_uur.SelectedValueChanged
         Try
-            Dim sAFile As New StringBuilder
-            Dim sBFile As New StringBuilder()
-            sAFile.Append(My.Settings.LogDir)
+            Dim sLocalFile As New StringBuilder
+            Dim sDestinationFile As New StringBuilder()
+            sLocalFile.Append(My.Settings.LogDir)
             If DG_Items.RowCount > 0 Then
                 ' Cells 2 to 5 are read by position: destination folder, base name, date format
                 ' and a number compared with 1.
-                sBFile.Append(DG_Items.SelectedCells(2).Value.ToString)
-                If Not sAFile.ToString.EndsWith("\") Then sAFile.Append("\")
-                If Not sBFile.ToString.EndsWith("\") Then sBFile.Append("\")
-                sAFile.Append(DG_Items.SelectedCells(3).Value.ToString) 'bestandsnaam opbouwen
-                sBFile.Append(DG_Items.SelectedCells(3).Value.ToString) 'bestandsnaam opbouwen
+                sDestinationFile.Append(DG_Items.SelectedCells(2).Value.ToString)
+                If Not sLocalFile.ToString.EndsWith("\") Then sLocalFile.Append("\")
+                If Not sDestinationFile.ToString.EndsWith("\") Then sDestinationFile.Append("\")
+                sLocalFile.Append(DG_Items.SelectedCells(3).Value.ToString) 'bestandsnaam opbouwen
+                sDestinationFile.Append(DG_Items.SelectedCells(3).Value.ToString) 'bestandsnaam opbouwen
 
                 If My.Settings.NoUseforCarmen = False Then
                     ' "yyy" writes the year with at least three digits, so a four-digit year comes
                     ' out unchanged. The suffix is always 8 digits.
-                    sAFile.Append(DTP_Uitzenddatum.Value.ToString("ddMMyyy"))
-                    sBFile.Append(DTP_Uitzenddatum.Value.ToString("ddMMyyy"))
+                    sLocalFile.Append(DTP_Uitzenddatum.Value.ToString("ddMMyyy"))
+                    sDestinationFile.Append(DTP_Uitzenddatum.Value.ToString("ddMMyyy"))
                 Else
                     If My.Settings.UseUitzendDatum Then
                         If Not DG_Items.SelectedCells(4).Value.ToString.Trim = String.Empty Then
@@ -205,8 +205,8 @@ DoNewEvaluation:
                             ' cmb_uur. Column 4 is otherwise used as a .NET custom date format.
                             sTemp = sTemp.Replace("hh", "")
                             sTemp = sTemp.Replace("HH", "")
-                            sAFile.Append(DTP_Uitzenddatum.Value.ToString(sTemp))
-                            sBFile.Append(DTP_Uitzenddatum.Value.ToString(sTemp))
+                            sLocalFile.Append(DTP_Uitzenddatum.Value.ToString(sTemp))
+                            sDestinationFile.Append(DTP_Uitzenddatum.Value.ToString(sTemp))
                         End If
                     End If
                 End If
@@ -216,8 +216,8 @@ DoNewEvaluation:
                         ' the hour picker is shown.
                         If DG_Items.SelectedCells(5).Value > 1 Then
                             cmb_uur.Visible = True
-                            sAFile.Append(cmb_uur.Text)
-                            sBFile.Append(cmb_uur.Text)
+                            sLocalFile.Append(cmb_uur.Text)
+                            sDestinationFile.Append(cmb_uur.Text)
                         Else
                             cmb_uur.Visible = False
                         End If
@@ -231,15 +231,15 @@ DoNewEvaluation:
                 ' The extension follows the saved AudioMP3 setting, which StartRecord also uses to
                 ' choose the encoder. The two must agree.
                 If My.Settings.AudioMP3 Then
-                    sAFile.Append(".mp3")
-                    sBFile.Append(".mp3")
+                    sLocalFile.Append(".mp3")
+                    sDestinationFile.Append(".mp3")
                 Else
-                    sAFile.Append(".wav")
-                    sBFile.Append(".wav")
+                    sLocalFile.Append(".wav")
+                    sDestinationFile.Append(".wav")
                 End If
-                lbl_ProgrammaNaam.Text = sAFile.ToString
-                lbl_ProgrammaNaam2.Text = sBFile.ToString
-                lbl_ProgrammaNaam2.Visible = Not sAFile.Equals(sBFile)
+                lbl_ProgrammaNaam.Text = sLocalFile.ToString
+                lbl_ProgrammaNaam2.Text = sDestinationFile.ToString
+                lbl_ProgrammaNaam2.Visible = Not sLocalFile.Equals(sDestinationFile)
             End If
         Catch ex As Exception
             My.Application.Log.WriteEntry(Now & " -- " & TypeName(Me) & " " & ex.Message & " " & ex.StackTrace)
