@@ -213,7 +213,7 @@ Partial Public Class frm_Main
             ' We add our new created VU Meter to our VuMeter collection through "GraphicBarsManager" property
             VuMeter = AudioSoundRecorder1.GraphicBarsManager.Create(Handle, ctrlPosition.Left, ctrlPosition.Top, ctrlPosition.Width, ctrlPosition.Height)
             ' Setting default recording levels audio range
-            AudioSoundRecorder1.GraphicBarsManager.SetRange(VuMeter, 0, 32767)
+            AudioSoundRecorder1.GraphicBarsManager.SetRange(VuMeter, 0, Short.MaxValue)
             ' Settings VU Meter to a better look
             Dim GraphicalSettings As New GRAPHIC_BAR_SETTINGS
             ' The current settings are read first, so only the three fields set below change and

@@ -383,7 +383,7 @@ DoNewEvaluation:
             Dim nErr As enumErrorCodes = AudioSoundRecorder1.ChangeInputDevice(nIndex)
             ' Zero means the device switch succeeded. Only then are the device, its channels and
             ' the saved Source updated.
-            If nErr = 0 Then
+            If nErr = enumErrorCodes.ERR_NOERROR Then
                 m_nCurrInputDevice = nIndex
                 cmb_DevInput.SelectedIndex = m_nCurrInputDevice
                 My.Settings.Source = m_nCurrInputDevice
