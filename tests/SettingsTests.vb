@@ -87,4 +87,18 @@ Public Class SettingsTests
             Close(frm)
         End Try
     End Sub
+
+    <Fact>
+    Public Sub ParametersTab_ChangesAreSavedAtExit()
+        Dim frm = StartMain()
+        frm.UD_Versterking.Value = 20
+        frm.chk_AutoGain.Checked = False
+        frm.ExitToolStripMenuItem.PerformClick()
+        Pump(100)
+        ' What the application framework does once the main form has closed.
+        GetType(ApplicationServices.WindowsFormsApplicationBase).GetMethod("OnShutdown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Programma_Recorder.My.MyProject.Application, Nothing)
+        Dim kept As New Programma_Recorder.My.MySettings()
+        Assert.Equal(20D, kept.Versterking)
+        Assert.False(kept.AutoGain)
+    End Sub
 End Class
